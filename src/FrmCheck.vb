@@ -12,7 +12,7 @@ Public Class FrmCheck
     Private Sub BtnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddDec.Click
         If TxtDec.Text.Trim(" ") = "" Then '不能对字符不赋值
             MsgBox("请指定字符ASCII码！")
-        ElseIf CInt(TxtDec.Text.Trim(" ")) >= 0 And CInt(TxtDec.Text.Trim(" ")) <= 255 Then
+        ElseIf IsNumeric(TxtDec.Text.Trim(" ")) AndAlso (CDbl(TxtDec.Text.Trim(" ")) >= 0 And CDbl(TxtDec.Text.Trim(" ")) <= 255) Then
             '字符有效范围为0-255
             AddChar(CInt(TxtDec.Text.Trim(" ")))
             ' Selecting the text lets the next code overwrite it.
@@ -26,7 +26,7 @@ Public Class FrmCheck
     Private Sub BtnAddHex_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddHex.Click
         If TxtHex.Text.Trim(" ") = "" Then '不能对字符不赋值
             MsgBox("请指定字符ASCII码(十六进制)！")
-        ElseIf CInt("&H" & TxtHex.Text.Trim(" ")) >= 0 And CInt("&H" & TxtHex.Text.Trim(" ")) <= 255 Then
+        ElseIf IsNumeric("&H" & TxtHex.Text.Trim(" ")) AndAlso (CDbl("&H" & TxtHex.Text.Trim(" ")) >= 0 And CDbl("&H" & TxtHex.Text.Trim(" ")) <= 255) Then
             '字符有效范围为0-255
             AddChar(CInt("&H" & TxtHex.Text.Trim(" ")))
             TxtHex.Focus()      '光标回到输入框上面来
@@ -39,7 +39,7 @@ Public Class FrmCheck
     Private Sub BtnAddOct_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddOct.Click
         If TxtOct.Text.Trim(" ") = "" Then '不能对字符不赋值
             MsgBox("请指定字符ASCII码！(八进制)")
-        ElseIf CInt("&O" & TxtOct.Text.Trim(" ")) >= 0 And CInt("&O" & TxtOct.Text.Trim(" ")) <= 255 Then
+        ElseIf IsNumeric("&O" & TxtOct.Text.Trim(" ")) AndAlso (CDbl("&O" & TxtOct.Text.Trim(" ")) >= 0 And CDbl("&O" & TxtOct.Text.Trim(" ")) <= 255) Then
             '字符有效范围为0-255
             AddChar(CInt("&O" & TxtOct.Text.Trim(" ")))
             TxtOct.Focus()      '光标回到输入框上面来

@@ -105,9 +105,15 @@ Public Class FrmCheckTests
                                             F.Close()
                                         End Sub
         PressModal("BtnAddDec", Answer)
-        Ctl("TxtHex").Text = "100"
-        PressModal("BtnAddHex", Answer)
-        Assert.Equal(2, Shown)
+        For Each Bad In {"100", "4G", "FFFFFFFF"}
+            Ctl("TxtHex").Text = Bad
+            PressModal("BtnAddHex", Answer)
+        Next
+        Ctl("TxtDec").Text = "abc"
+        PressModal("BtnAddDec", Answer)
+        Ctl("TxtOct").Text = "8"
+        PressModal("BtnAddOct", Answer)
+        Assert.Equal(6, Shown)
         Assert.Equal("", Ctl("TxtStr").Text)
         Assert.Equal("欢迎使用数据检验助手", Ctl("LblNotice").Text)
     End Sub
