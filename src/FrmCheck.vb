@@ -1,6 +1,6 @@
 Public Class FrmCheck
     ''' <summary>
-    ''' Holds 51 codes, indices 0 to 50.
+    ''' Starts with 51 slots, indices 0 to 50; AddChar adds a slot when they are all used.
     ''' </summary>
     Dim MyStr(50) As Int16      '定义字符串数组
     Dim MyCheck As String       '提取出A$字符串后A只取值。
@@ -54,6 +54,7 @@ Public Class FrmCheck
     ''' stay in step.
     ''' </summary>
     Private Sub AddChar(ByVal DataChar As Int16)
+        If MyStrIndex > UBound(MyStr) Then ReDim Preserve MyStr(MyStrIndex)
         MyStr(MyStrIndex) = DataChar '数组赋值
         TxtStrAll.Text = TxtStrAll.Text + "Chr(" + CStr(DataChar) + ")  "    '需要显示单个字符
         TxtStr.Text = TxtStr.Text + Chr(MyStr(MyStrIndex))  '字符串加上字符
@@ -69,7 +70,7 @@ Public Class FrmCheck
 
     Private Sub BtnClearStr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClearStr.Click
         Dim Index1 As Int16
-        ' Clears all 51 slots, not just the ones in use.
+        ' Clears slots 0 to 50, not just the ones in use.
         For Index1 = 0 To 50
             MyStr(Index1) = 0
         Next

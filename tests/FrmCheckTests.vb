@@ -60,6 +60,11 @@ Public Class FrmCheckTests
         Assert.Equal("Chr(65)  Chr(66)  Chr(67)  ", Ctl("TxtStrAll").Text)
         Assert.Equal("ABC", Ctl("TxtStr").Text)
         Assert.Equal("字符串长度为3", Ctl("LblNotice").Text)
+        For Count = 4 To 52
+            Add("TxtDec", "BtnAddDec", "65")
+        Next
+        Assert.Equal(52, Ctl("TxtStr").Text.Length)
+        Assert.Equal("字符串长度为52", Ctl("LblNotice").Text)
     End Sub
 
     <Fact>
