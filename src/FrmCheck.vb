@@ -186,14 +186,14 @@ Public Class FrmCheck
             Dim IndexMove As Int16
             For IndexMove = 1 To 8
                 If ResultOfCheck And &H1 Then '有进位
-                    ResultOfCheck = ResultOfCheck >> 1
+                    ResultOfCheck = (ResultOfCheck >> 1) And &H7FFFFFFF
                     ResultOfCheck = ResultOfCheck Xor &HEDB88320
                 Else '无进位
-                    ResultOfCheck = ResultOfCheck >> 1
+                    ResultOfCheck = (ResultOfCheck >> 1) And &H7FFFFFFF
                 End If
             Next IndexMove
         Next IndexA
-        TxtCheck.Text = Hex(ResultOfCheck)
+        TxtCheck.Text = Hex(Not ResultOfCheck)
     End Sub
 
     Private Sub BtnCRC16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCRC16.Click

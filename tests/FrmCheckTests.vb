@@ -88,6 +88,16 @@ Public Class FrmCheckTests
     End Sub
 
     <Fact>
+    Public Sub Crc32IsTheStandardOne()
+        For Each Digit In "123456789"
+            Add("TxtDec", "BtnAddDec", CStr(AscW(Digit)))
+        Next
+        Ctl("BtnCRC32").Enabled = True
+        Press("BtnCRC32")
+        Assert.Equal("CBF43926", Ctl("TxtCheck").Text)
+    End Sub
+
+    <Fact>
     Public Sub LrcIsModbusAscii()
         For Each Code In {"48", "49", "48", "51"}
             Add("TxtDec", "BtnAddDec", Code)
