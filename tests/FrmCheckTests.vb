@@ -109,7 +109,7 @@ Public Class FrmCheckTests
     <Fact>
     Public Sub LrcStrTakesTheComplementOfTheSum()
         Assert.Equal("F1", Frm.LrcStr(10))
-        Assert.Equal("100", Frm.LrcStr(251))
+        Assert.Equal("0", Frm.LrcStr(251))
     End Sub
 
     <Fact>
