@@ -9,7 +9,7 @@ Public Class FrmCheck
     ''' </summary>
     Dim MyStrIndex As Int16     '定义字符串数组指针
 
-    Private Sub BtnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddDec.Click
+    Private Sub BtnAddDec_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnAddDec.Click
         If TxtDec.Text.Trim(" ") = "" Then '不能对字符不赋值
             MsgBox("请指定字符ASCII码！")
         ElseIf IsNumeric(TxtDec.Text.Trim(" ")) AndAlso (CDbl(TxtDec.Text.Trim(" ")) >= 0 And CDbl(TxtDec.Text.Trim(" ")) <= 255) Then
