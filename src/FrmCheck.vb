@@ -104,7 +104,7 @@ Public Class FrmCheck
     ''' LRC over the stored codes read as hex-digit text, two characters per byte. Example: "0103"
     ''' gives 01 + 03 = 4, then 4 Xor FF = FB, FB + 1 = FC.
     ''' </summary>
-    Private Sub DALRODOR_LRC()
+    Private Sub CalcLRC()
         Dim A$, B$, CharInput$, D$ '定义字符串变量
         Dim Index1 As Int16
         A$ = CStr(0)
@@ -126,11 +126,11 @@ Public Class FrmCheck
     End Sub
 
     Private Sub BtnLRC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLRC.Click
-        DALRODOR_LRC()
+        CalcLRC()
     End Sub
 
     Private Sub BtnCRC32_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCRC32.Click
-        DALRODOR_CRC32()
+        CalcCRC32()
     End Sub
 
     ''' <summary>
@@ -151,7 +151,7 @@ Public Class FrmCheck
     ''' Modbus RTU CRC-16 over the stored codes: start at FFFF, each byte XORed into the low end,
     ''' eight right shifts, XOR with 1 + &amp;HA000 = &amp;HA001 when a 1 bit drops out.
     ''' </summary>
-    Private Sub DALRODOR_CRC16()
+    Private Sub CalcCRC16()
         '本函数用于对数组mystr()进行CRC16校验
         '考虑到显示数据方便，输入数据，必须是单字节的。计算也按单字节方式计算。
         '但输出也为两个字节的值，两字节是比一字节的精度要高的。故输入也为单字节，输出为双字节。
@@ -177,7 +177,7 @@ Public Class FrmCheck
         TxtCheck.Text = Hex(ResultOfCheck)
     End Sub
 
-    Private Sub DALRODOR_CRC32()
+    Private Sub CalcCRC32()
         Dim ResultOfCheck As Int32
         ResultOfCheck = &HFFFFFFFF '初始值
         Dim IndexA As Int16
@@ -197,7 +197,7 @@ Public Class FrmCheck
     End Sub
 
     Private Sub BtnCRC16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCRC16.Click
-        DALRODOR_CRC16()
+        CalcCRC16()
     End Sub
 
     Private Sub Test()
