@@ -149,7 +149,7 @@ Public Class FrmCheck
 
     ''' <summary>
     ''' Modbus RTU CRC-16 over the stored codes: start at FFFF, each byte XORed into the low end,
-    ''' eight right shifts, XOR with 1 + &amp;HA000 = &amp;HA001 when a 1 bit drops out.
+    ''' eight right shifts, XOR with &amp;HA001 when a 1 bit drops out.
     ''' </summary>
     Private Sub CalcCRC16()
         '本函数用于对数组mystr()进行CRC16校验
@@ -167,7 +167,7 @@ Public Class FrmCheck
             For IndexMove = 1 To 8
                 If (ResultOfCheck And &H1) <> 0 Then '有进位
                     ResultOfCheck = ResultOfCheck >> 1
-                    ResultOfCheck = ResultOfCheck Xor (1 + &HA000)
+                    ResultOfCheck = ResultOfCheck Xor &HA001
                 Else '无进位
                     ResultOfCheck = ResultOfCheck >> 1
                 End If
