@@ -85,17 +85,16 @@ Public Class FrmCheck
     ''' Same LRC computation, taken from the text in TxtStr instead of MyStr.
     ''' </summary>
     Private Sub GetLRC()
-        Dim A$, B$, C$, D$ '定义字符串变量
+        Dim A$, B$, C$ '定义字符串变量
         Dim W As Int16
-        A$ = CStr(0)
+        A$ = "0"
         C$ = TxtStr.Text
-        D$ = CStr(Len(C$))
-        For W = 1 To CShort(D$) Step 2 '小于D长度
+        For W = 1 To Len(C$) Step 2 '小于C长度
             B$ = Mid$(C$, W, 2) '分取[C$]字符串从W起取两个字符
             A$ = CStr(CDbl(A$) + Val("&H" + B$)) '相加
         Next W '计数器加1，返回 FOR 语句
         A$ = CStr(CLng(A$) Xor &HFF)
-        A$ = CStr(CDbl(A$) + CDbl(1)) '异或后加1
+        A$ = CStr(CDbl(A$) + 1) '异或后加1
         A$ = CStr(CLng(A$) And &HFF) '取最低2位
         TxtCheck.Text = Hex$(A$) '输出结果
     End Sub
@@ -105,22 +104,21 @@ Public Class FrmCheck
     ''' gives 01 + 03 = 4, then 4 Xor FF = FB, FB + 1 = FC.
     ''' </summary>
     Private Sub CalcLRC()
-        Dim A$, B$, CharInput$, D$ '定义字符串变量
+        Dim A$, B$, CharInput$ '定义字符串变量
         Dim Index1 As Int16
-        A$ = CStr(0)
+        A$ = "0"
         CharInput$ = "" '赋初值
         For Index1 = 0 To (MyStrIndex - 1)
             CharInput$ = CharInput$ + Chr(MyStr(Index1))
         Next
-        D$ = CStr(Len(CharInput$))
-        For Index1 = 1 To CShort(D$) Step 2 '小于D长度
+        For Index1 = 1 To Len(CharInput$) Step 2 '小于CharInput长度
             B$ = Mid(CharInput$, Index1, 2) '分取[CharInput$]字符串从Index1起取两个字符
             A$ = CStr(CDbl(A$) + Val("&H" + B$)) '相加
         Next Index1 '计数器加1，返回 FOR 语句
         ' XOR with FF, add 1 and keep the low byte: this is the two's complement of the sum,
         ' modulo 256.
         A$ = CStr(CLng(A$) Xor &HFF)
-        A$ = CStr(CDbl(A$) + CDbl(1)) '异或后加1
+        A$ = CStr(CDbl(A$) + 1) '异或后加1
         A$ = CStr(CLng(A$) And &HFF) '取最低2位
         TxtCheck.Text = Hex$(A$) '输出结果
     End Sub
