@@ -135,9 +135,9 @@ Public Class FrmCheck
     ''' Mod binds before the minus: 4 + 10 + 1 = 15 gives 256 - 15 = 241, shown as F1. A sum that is
     ''' a multiple of 256 gives 0.
     ''' </summary>
-    Function LrcStr(ByVal str1 As Int32) As String '输入数据
+    Function LrcStr(ByVal InputData As Int32) As String '输入数据
         Dim AddForLrc As Int32
-        AddForLrc = 4 + str1 + 1
+        AddForLrc = 4 + InputData + 1
         LrcStr = Hex((256 - AddForLrc Mod 256) And &HFF)
     End Function
 
